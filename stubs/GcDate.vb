@@ -73,8 +73,8 @@ Namespace GrapeCity.Win.Editors
                 Index += 1
             Next
             If Index <> Numbers.Count OrElse Not Parts.ContainsKey(GetType(DateFields.DateYearField)) Then Return
-            Dim Day As Integer = 1
-            Parts.TryGetValue(GetType(DateFields.DateDayField), Day)
+            Dim Day As Integer
+            If Not Parts.TryGetValue(GetType(DateFields.DateDayField), Day) Then Day = 1
             Try
                 Value = New Date(Parts(GetType(DateFields.DateYearField)), Parts(GetType(DateFields.DateMonthField)), Day)
             Catch ex As ArgumentException
