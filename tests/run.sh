@@ -9,6 +9,7 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export HOME=$(mktemp -d) MONO_IOMAP=all
 set +e
 mono "$runner" bin/Tests.exe -noshadow -parallel none -xml "$HOME/results.xml" "$@"
+pkill -f "$PWD/bin/YDdrjt01.exe"   # a preview that a failed test left open
 python3 - "$HOME/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find("assembly")
