@@ -221,6 +221,12 @@ Namespace DataDynamics.ActiveReports.Viewer
             ScrollBars = System.Windows.Forms.ScrollBars.Both
         End Sub
 
+        ' Shows the text unselected.
+        Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+            MyBase.OnGotFocus(e)
+            SelectionLength = 0
+        End Sub
+
         Public WriteOnly Property Document As Document
             Set(ByVal value As Document)
                 Text = Replace(value.ToString, vbLf, vbCrLf)

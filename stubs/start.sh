@@ -19,5 +19,6 @@ rm -f "$work/YukaidrDB.mdb"
 cat "$root/YDComMbsd/YukaidrDB.sql" "$root/stubs/seed.sql" | sqlite3 "$work/YukaidrDB.mdb"
 program=${1:-YDdrjt00}
 shift || true
+[ -f "$root/bin/$program.exe" ] || dotnet build "$root/YDdrjt.sln" -v q -nologo
 export MONO_IOMAP=all
 exec mono "$root/bin/$program.exe" "$@"
