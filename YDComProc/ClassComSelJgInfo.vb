@@ -4,13 +4,13 @@
 '************************************************************************************************
 Public Class ClassComSelJgInfo
 
-    Public JgyNo As String          ' 事業所番号
-    Public JgyMei As String         ' 事業所名
-    Public PostCD As String         ' 郵便番号
-    Public Address As String        ' 住所
-    Public TelNo As String          ' 電話番号,FAX番号
-    Public KanriPost As String      ' 管理者役職
-    Public KanriMei As String       ' 管理者名
+    Public Property JgyNo As String         ' 事業所番号
+    Public Property JgyMei As String        ' 事業所名
+    Public Property PostCD As String        ' 郵便番号
+    Public Property Address As String       ' 住所
+    Public Property TelNo As String         ' 電話番号,FAX番号
+    Public Property KanriPost As String     ' 管理者役職
+    Public Property KanriMei As String      ' 管理者名
 
     Private Function InfoFileName() As String
         Return New ClassComReg().ReadRegValue("COMMON", "TempPath") & "YDJgyInfo.txt"
