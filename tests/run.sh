@@ -7,8 +7,6 @@ dotnet build YDdrjt.sln -v q -nologo
 packages=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
 runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export HOME=$(mktemp -d) MONO_IOMAP=all
-display=${DISPLAY#*:}
-for i in $(seq 50); do [ -S "/tmp/.X11-unix/X${display%%.*}" ] && break; sleep 0.2; done   # the X server is up
 set +e
 mono "$runner" bin/Tests.exe -noshadow -parallel none -xml "$HOME/results.xml" "$@"
 pkill -f "$PWD/bin/YDdrjt01.exe"   # a preview that a failed test left open
