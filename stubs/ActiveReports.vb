@@ -108,19 +108,13 @@ Namespace DataDynamics.ActiveReports
     Public Class TextBox
         Inherits ARControl
 
-        Private mValue As Object
-
         Public Property CanGrow As Boolean
         Public Property MultiLine As Boolean
         Public Property OutputFormat As String
 
         ' Setting Value sets Text to the value in OutputFormat.
-        Public Property Value As Object
-            Get
-                Return mValue
-            End Get
+        Public WriteOnly Property Value As Object
             Set(ByVal value As Object)
-                mValue = value
                 Text = Strings.Format(value, OutputFormat)
             End Set
         End Property

@@ -17,6 +17,10 @@ Public Class FormSelectTests
         Return Find(Of ToolStrip)(Form, "ToolStrip1").Items(Name)
     End Function
 
+    Private Shared Sub ClickShow(ByVal Form As Form)
+        Find(Of Button)(Form, "ButtonShow").PerformClick()
+    End Sub
+
     Private Shared Function ShowForm() As FormSelect
         Dim Form As New FormSelect
         Form.Show()
@@ -71,7 +75,7 @@ Public Class FormSelectTests
     Public Sub ShowListsTheRecipientsOfProviderMonthAndPrefecture()
         Using Form As FormSelect = ShowForm()
             Dim Grid As C1FlexGrid = Find(Of C1FlexGrid)(Form, "FGridList")
-            Find(Of Button)(Form, "ButtonShow").PerformClick()
+            ClickShow(Form)
 
             Assert.Equal(4, Grid.Rows.Count)
             ' Billed = SeikyuuGaku + TkTaiSeikyuu; column 10 = DecRyoFtn - JoseiSeikyuu (Null as 0);
@@ -89,7 +93,7 @@ Public Class FormSelectTests
             Find(Of ComboBox)(Form, "ComboJigyoMei").SelectedIndex = 1
             Assert.False(Tool(Form, "TButtonPrint").Enabled)
             Find(Of ComboBox)(Form, "ComboCityMei").SelectedIndex = 1
-            Find(Of Button)(Form, "ButtonShow").PerformClick()
+            ClickShow(Form)
             Assert.Equal(2, Grid.Rows.Count)
             Assert.Equal("1400000044", Grid(1, 1))
             Assert.Equal(Color.Red, RowColor(Grid, 1))
@@ -100,11 +104,11 @@ Public Class FormSelectTests
     Public Sub ShowWithNoneFoundOrNoMonthGivesMessage()
         Using Form As FormSelect = ShowForm()
             Find(Of ComboBox)(Form, "ComboCityMei").SelectedIndex = 2
-            Assert.Equal({"対象となる受給者がいません。"}, Answer(Sub() Find(Of Button)(Form, "ButtonShow").PerformClick()))
+            Assert.Equal({"対象となる受給者がいません。"}, Answer(Sub() ClickShow(Form)))
             Assert.False(Tool(Form, "TButtonPrint").Enabled)
 
             Find(Of GcDate)(Form, "GcDateSvcMonth").Text = ""
-            Assert.Equal({"サービス年月を指定してください。"}, Answer(Sub() Find(Of Button)(Form, "ButtonShow").PerformClick()))
+            Assert.Equal({"サービス年月を指定してください。"}, Answer(Sub() ClickShow(Form)))
         End Using
     End Sub
 
@@ -112,7 +116,7 @@ Public Class FormSelectTests
     Public Sub SelectAllAndCancelAllTickEveryRow()
         Using Form As FormSelect = ShowForm()
             Dim Grid As C1FlexGrid = Find(Of C1FlexGrid)(Form, "FGridList")
-            Find(Of Button)(Form, "ButtonShow").PerformClick()
+            ClickShow(Form)
             Tool(Form, "TButtonAllSelect").PerformClick()
             Assert.All(Enumerable.Range(1, 3), Sub(Row) Assert.Equal(True, Grid(Row, 0)))
             Tool(Form, "TButtonAllCancel").PerformClick()
@@ -125,7 +129,7 @@ Public Class FormSelectTests
         Dim Form As FormSelect = ShowForm()
         Dim Grid As C1FlexGrid = Find(Of C1FlexGrid)(Form, "FGridList")
         Dim PrintProc As Reflection.FieldInfo = GetType(FormSelect).GetField("hPrintProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Find(Of Button)(Form, "ButtonShow").PerformClick()
+        ClickShow(Form)
 
         Assert.Equal({"出力する受給者を選択してください。"}, Answer(Sub() Tool(Form, "TButtonPrint").PerformClick()))
         Assert.Null(PrintProc.GetValue(Form))
