@@ -137,8 +137,14 @@ Public Class FormSelectTests
         Assert.Equal({"受領年月日を入力してください。"}, Answer(Sub() Tool(Form, "TButtonPrint").PerformClick()))
         Find(Of GcDate)(Form, "GcDateJuryouDay").Text = "2024年3月5日"
 
-        ' Only ticked rows are written, in the order the print program reads them.
         Grid(3, 0) = True
+        ' An options file that cannot be written gives a message, and nothing is started.
+        Directory.CreateDirectory(TempPath & "YDPrtInfo.txt")
+        Assert.Single(Answer(Sub() Tool(Form, "TButtonPrint").PerformClick()))
+        Assert.Null(PrintProc.GetValue(Form))
+        Directory.Delete(TempPath & "YDPrtInfo.txt")
+
+        ' Only ticked rows are written, in the order the print program reads them.
         Tool(Form, "TButtonPrint").PerformClick()
         CType(PrintProc.GetValue(Form), Process).WaitForExit()
         Assert.Equal({"1300000022,田中　美咲,田中　さくら,30000,27000,0,1000,2000,放課後等デイサービス費"}, File.ReadAllLines(TempPath & "YDJkySel.txt"))

@@ -243,6 +243,7 @@ Public Class FormSelect
             ' page, so the print program must read the file in that same encoding.
             My.Computer.FileSystem.WriteAllText(wFileName, wData, False, System.Text.Encoding.Default)
         Catch ex As Exception
+            ComProc.SystemErrMsgShow("ファイル書き込みエラー", ex.Message)
             My.Application.Log.WriteException(ex)
             GoTo SubExt
         End Try
