@@ -8,7 +8,7 @@ Public Class FormSelect
 
     '************************************************************************************************
     '
-    '   関数名：FormJisseki_FormClosed()
+    '   関数名：FormSelect_FormClosed()
     '
     '   機能：フォームクローズ処理
     '
@@ -19,7 +19,7 @@ Public Class FormSelect
     '   -----------------------------------------------------------------------------------------------
     '   作成日：2013/05/13
     '************************************************************************************************
-    Private Sub FormJisseki_FormClosed(ByVal sender As System.Object, _
+    Private Sub FormSelect_FormClosed(ByVal sender As System.Object, _
         ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         'レコードセットオブジェクト削除
@@ -46,7 +46,7 @@ Public Class FormSelect
 
     '************************************************************************************************
     '
-    '   関数名：FormJisseki_FormClosing()
+    '   関数名：FormSelect_FormClosing()
     '
     '   機能：フォームクロージング処理
     '
@@ -57,7 +57,7 @@ Public Class FormSelect
     '   -----------------------------------------------------------------------------------------------
     '   作成日：2013/05/13
     '************************************************************************************************
-    Private Sub FormJisseki_FormClosing(ByVal sender As System.Object, _
+    Private Sub FormSelect_FormClosing(ByVal sender As System.Object, _
         ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim ComProc As New YDComProc.ClassComProc
         '印刷処理のチェック
@@ -68,7 +68,7 @@ Public Class FormSelect
         ComProc = Nothing
     End Sub
 
-    Private Sub FormJisseki_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormSelect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '****************************************************************************
         '   機能：フォームロードイベント
