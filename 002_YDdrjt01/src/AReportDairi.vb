@@ -37,7 +37,7 @@ Public Class AReportDairi
         Me.fldKanriPost.Text = ComSelJg.KanriPost
         Me.fldKanrisyaName.Text = ComSelJg.KanriMei
 
-        Dim strSplit() As String = New String(1) {}
+        Dim strSplit() As String
 
         ' TelNo must hold phone and fax joined by a comma; without one, strSplit(1) does not exist
         ' and this throws.
