@@ -202,8 +202,8 @@ Module ModuleYDdrjt01
 
         Dim wkstr As String
 
-        ' Removing spaces turns a blank "- -" into "--", which becomes empty. For example, "
-        ' 03-1234 " becomes "03-1234".
+        ' Removing spaces turns a blank "- -" into "--", which becomes empty. For example,
+        ' " 03-1234 " becomes "03-1234".
         wkstr = Replace(TelNo, " ", "")
         If wkstr = "--" Then
             Return ""
